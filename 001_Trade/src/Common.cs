@@ -1,4 +1,5 @@
 using System;
+using System.Globalization;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 
@@ -29,9 +30,9 @@ namespace Trade
             // digit count such as -1 gives 0.1, which rounds to tens.
             decimal decDigit = new decimal(Math.Pow(10, _intDigit));
             decimal decValue;
-            // The double goes through its text form into a decimal. If that text does not parse,
-            // decValue stays 0 and the result is 0.
-            decimal.TryParse(Conversions.ToString(_dblValue), out decValue);
+            // The double goes through its text form, exponent notation included, into a decimal.
+            // If that text does not parse, decValue stays 0 and the result is 0.
+            decimal.TryParse(Conversions.ToString(_dblValue), NumberStyles.Number | NumberStyles.AllowExponent, null, out decValue);
 
             // Positive values round up and zero or negative values round down, so rounding is
             // always away from zero. For example, 1.231 with 2 digits becomes 1.24, and -1.231

@@ -11,6 +11,7 @@ namespace Trade
         [InlineData(1.231, 2, 1.24)]
         [InlineData(-1.231, 2, -1.24)]
         [InlineData(1231.0, -1, 1240.0)]
+        [InlineData(0.00001, 2, 0.01)]
         public void getNumericAlignedRoundsAwayFromZero(double value, int digit, double expected)
         {
             Assert.Equal(expected, common.getNumericAligned(value, digit));
