@@ -37,10 +37,10 @@ namespace Trade
             // Positive values round up and zero or negative values round down, so rounding is
             // always away from zero. For example, 1.231 with 2 digits becomes 1.24, and -1.231
             // becomes -1.24.
-            if (decimal.Compare(decValue, decimal.Zero) > 0)
-                return Convert.ToDouble(decimal.Divide(Math.Ceiling(decimal.Multiply(decValue, decDigit)), decDigit));
+            if (decValue > decimal.Zero)
+                return Convert.ToDouble(Math.Ceiling(decValue * decDigit) / decDigit);
             else
-                return Convert.ToDouble(decimal.Divide(Math.Floor(decimal.Multiply(decValue, decDigit)), decDigit));
+                return Convert.ToDouble(Math.Floor(decValue * decDigit) / decDigit);
         }
 
         /**
